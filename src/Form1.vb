@@ -1,0 +1,64 @@
+Public Class Form1
+
+    ''' <summary>
+    ''' Start page copy, set only at load and after the settings dialog.
+    ''' </summary>
+    Dim startseite As String
+
+    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+
+        startseite = einstellungen.KryptonTextBox1.Text
+
+        ' Started before the first navigation so the title and address follow the page from the
+        ' start.
+        fenstertitlel.Enabled = True
+        alnevik_browser.Navigate(startseite)
+
+
+    End Sub
+
+    Private Sub ToolStripButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton1.Click
+        alnevik_browser.Navigate(strip_url_text.Text)
+    End Sub
+
+    Private Sub strip_btn_back_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles strip_btn_back.Click
+        alnevik_browser.GoBack()
+    End Sub
+
+    Private Sub strip_btn_forward_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles strip_btn_forward.Click
+        alnevik_browser.GoForward()
+    End Sub
+
+    Private Sub strip_btn_stop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles strip_btn_stop.Click
+        alnevik_browser.Stop()
+    End Sub
+
+    Private Sub strip_btn_refresh_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles strip_btn_refresh.Click
+        alnevik_browser.Refresh()
+    End Sub
+
+    Private Sub strip_btn_home_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles strip_btn_home.Click
+        alnevik_browser.Navigate(startseite)
+    End Sub
+
+    ''' <summary>
+    ''' Polls instead of handling browser events. With no Interval set, it ticks every 100 ms and
+    ''' overwrites the window title and address box each time.
+    ''' </summary>
+    Private Sub fenstertitlel_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles fenstertitlel.Tick
+        Me.Text = alnevik_browser.DocumentTitle
+        strip_url_text.Text = alnevik_browser.Url.OriginalString
+    End Sub
+
+    
+    Private Sub EinstellungenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EinstellungenToolStripMenuItem.Click
+        einstellungen.ShowDialog()
+        ' Read again after the dialog closes, whichever button closed it. Only Home uses the new
+        ' value; the open page stays.
+        startseite = einstellungen.KryptonTextBox1.Text
+    End Sub
+
+    Private Sub ToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem1.Click
+        Me.Close()
+    End Sub
+End Class
