@@ -5,6 +5,11 @@ Public Class Form1
     ''' </summary>
     Dim startseite As String
 
+    ''' <summary>
+    ''' The browser's address last written into the address box.
+    ''' </summary>
+    Dim adresse As String
+
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         startseite = einstellungen.KryptonTextBox1.Text
@@ -43,11 +48,15 @@ Public Class Form1
 
     ''' <summary>
     ''' Polls instead of handling browser events. With no Interval set, it ticks every 100 ms and
-    ''' overwrites the window title and address box each time.
+    ''' overwrites the window title each time; the address box only when the address has changed,
+    ''' so that what the user types stays until a new page is shown.
     ''' </summary>
     Private Sub fenstertitlel_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles fenstertitlel.Tick
         Me.Text = alnevik_browser.DocumentTitle
-        strip_url_text.Text = alnevik_browser.Url.OriginalString
+        If alnevik_browser.Url.OriginalString <> adresse Then
+            adresse = alnevik_browser.Url.OriginalString
+            strip_url_text.Text = adresse
+        End If
     End Sub
 
     

@@ -1,0 +1,3 @@
+Public Class einstellungen
+
+End Class
