@@ -44,7 +44,7 @@ Partial Class Form1
         Me.strip_url_text = New System.Windows.Forms.ToolStripComboBox()
         Me.ToolStripButton1 = New System.Windows.Forms.ToolStripButton()
         Me.alnevik_browser = New Skybound.Gecko.GeckoWebBrowser()
-        Me.fenstertitlel = New System.Windows.Forms.Timer(Me.components)
+        Me.fenstertitel = New System.Windows.Forms.Timer(Me.components)
         Me.ToolStripSeparator1 = New System.Windows.Forms.ToolStripSeparator()
         Me.ToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.MenuStrip1.SuspendLayout()
@@ -196,7 +196,7 @@ Partial Class Form1
         Me.alnevik_browser.Size = New System.Drawing.Size(1047, 382)
         Me.alnevik_browser.TabIndex = 2
         '
-        'fenstertitlel
+        'fenstertitel
         '
         '
         'ToolStripSeparator1
@@ -249,7 +249,7 @@ Partial Class Form1
     Friend WithEvents strip_btn_stop As System.Windows.Forms.ToolStripButton
     Friend WithEvents alnevik_browser As Skybound.Gecko.GeckoWebBrowser
     Friend WithEvents ToolStripButton1 As System.Windows.Forms.ToolStripButton
-    Friend WithEvents fenstertitlel As System.Windows.Forms.Timer
+    Friend WithEvents fenstertitel As System.Windows.Forms.Timer
     Friend WithEvents EinstellungenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem

@@ -16,7 +16,7 @@ Public Class Form1
 
         ' Started before the first navigation so the title and address follow the page from the
         ' start.
-        fenstertitlel.Enabled = True
+        fenstertitel.Enabled = True
         alnevik_browser.Navigate(startseite)
 
 
@@ -51,7 +51,7 @@ Public Class Form1
     ''' overwrites the window title each time; the address box only when the address has changed,
     ''' so that what the user types stays until a new page is shown.
     ''' </summary>
-    Private Sub fenstertitlel_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles fenstertitlel.Tick
+    Private Sub fenstertitlel_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles fenstertitel.Tick
         Me.Text = alnevik_browser.DocumentTitle
         If alnevik_browser.Url.OriginalString <> adresse Then
             adresse = alnevik_browser.Url.OriginalString
