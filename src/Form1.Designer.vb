@@ -42,11 +42,11 @@ Partial Class Form1
         Me.strip_btn_refresh = New System.Windows.Forms.ToolStripButton()
         Me.strip_btn_home = New System.Windows.Forms.ToolStripButton()
         Me.strip_url_text = New System.Windows.Forms.ToolStripComboBox()
-        Me.ToolStripButton1 = New System.Windows.Forms.ToolStripButton()
+        Me.strip_btn_go = New System.Windows.Forms.ToolStripButton()
         Me.alnevik_browser = New Skybound.Gecko.GeckoWebBrowser()
         Me.fenstertitel = New System.Windows.Forms.Timer(Me.components)
         Me.ToolStripSeparator1 = New System.Windows.Forms.ToolStripSeparator()
-        Me.ToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.BeendenToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.MenuStrip1.SuspendLayout()
         Me.ToolStrip1.SuspendLayout()
         Me.SuspendLayout()
@@ -71,7 +71,7 @@ Partial Class Form1
         '
         'DateiToolStripMenuItem
         '
-        Me.DateiToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.EinstellungenToolStripMenuItem, Me.ToolStripSeparator1, Me.ToolStripMenuItem1})
+        Me.DateiToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.EinstellungenToolStripMenuItem, Me.ToolStripSeparator1, Me.BeendenToolStripMenuItem})
         Me.DateiToolStripMenuItem.Name = "DateiToolStripMenuItem"
         Me.DateiToolStripMenuItem.Size = New System.Drawing.Size(46, 20)
         Me.DateiToolStripMenuItem.Text = "&Datei"
@@ -122,7 +122,7 @@ Partial Class Form1
         '
         Me.ToolStrip1.Font = New System.Drawing.Font("Segoe UI", 9.0!)
         Me.ToolStrip1.GripStyle = System.Windows.Forms.ToolStripGripStyle.Hidden
-        Me.ToolStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.strip_btn_back, Me.strip_btn_forward, Me.strip_btn_stop, Me.strip_btn_refresh, Me.strip_btn_home, Me.strip_url_text, Me.ToolStripButton1})
+        Me.ToolStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.strip_btn_back, Me.strip_btn_forward, Me.strip_btn_stop, Me.strip_btn_refresh, Me.strip_btn_home, Me.strip_url_text, Me.strip_btn_go})
         Me.ToolStrip1.Location = New System.Drawing.Point(0, 24)
         Me.ToolStrip1.Name = "ToolStrip1"
         Me.ToolStrip1.Size = New System.Drawing.Size(1047, 25)
@@ -179,14 +179,14 @@ Partial Class Form1
         Me.strip_url_text.Name = "strip_url_text"
         Me.strip_url_text.Size = New System.Drawing.Size(800, 25)
         '
-        'ToolStripButton1
+        'strip_btn_go
         '
-        Me.ToolStripButton1.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
-        Me.ToolStripButton1.Image = CType(resources.GetObject("ToolStripButton1.Image"), System.Drawing.Image)
-        Me.ToolStripButton1.ImageTransparentColor = System.Drawing.Color.Magenta
-        Me.ToolStripButton1.Name = "ToolStripButton1"
-        Me.ToolStripButton1.Size = New System.Drawing.Size(23, 22)
-        Me.ToolStripButton1.Text = "ToolStripButton1"
+        Me.strip_btn_go.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.strip_btn_go.Image = CType(resources.GetObject("strip_btn_go.Image"), System.Drawing.Image)
+        Me.strip_btn_go.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.strip_btn_go.Name = "strip_btn_go"
+        Me.strip_btn_go.Size = New System.Drawing.Size(23, 22)
+        Me.strip_btn_go.Text = "ToolStripButton1"
         '
         'alnevik_browser
         '
@@ -204,11 +204,11 @@ Partial Class Form1
         Me.ToolStripSeparator1.Name = "ToolStripSeparator1"
         Me.ToolStripSeparator1.Size = New System.Drawing.Size(149, 6)
         '
-        'ToolStripMenuItem1
+        'BeendenToolStripMenuItem
         '
-        Me.ToolStripMenuItem1.Name = "ToolStripMenuItem1"
-        Me.ToolStripMenuItem1.Size = New System.Drawing.Size(152, 22)
-        Me.ToolStripMenuItem1.Text = "&Beenden"
+        Me.BeendenToolStripMenuItem.Name = "BeendenToolStripMenuItem"
+        Me.BeendenToolStripMenuItem.Size = New System.Drawing.Size(152, 22)
+        Me.BeendenToolStripMenuItem.Text = "&Beenden"
         '
         'Form1
         '
@@ -248,10 +248,10 @@ Partial Class Form1
     Friend WithEvents strip_url_text As System.Windows.Forms.ToolStripComboBox
     Friend WithEvents strip_btn_stop As System.Windows.Forms.ToolStripButton
     Friend WithEvents alnevik_browser As Skybound.Gecko.GeckoWebBrowser
-    Friend WithEvents ToolStripButton1 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents strip_btn_go As System.Windows.Forms.ToolStripButton
     Friend WithEvents fenstertitel As System.Windows.Forms.Timer
     Friend WithEvents EinstellungenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BeendenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
 
 End Class

@@ -22,7 +22,7 @@ Public Class Form1
 
     End Sub
 
-    Private Sub ToolStripButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton1.Click
+    Private Sub strip_btn_go_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles strip_btn_go.Click
         alnevik_browser.Navigate(strip_url_text.Text)
     End Sub
 
@@ -67,7 +67,7 @@ Public Class Form1
         startseite = einstellungen.KryptonTextBox1.Text
     End Sub
 
-    Private Sub ToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem1.Click
+    Private Sub BeendenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BeendenToolStripMenuItem.Click
         Me.Close()
     End Sub
 End Class

@@ -35,7 +35,7 @@ Public Class Form1Tests
 
     Private Shared Sub Go(ByVal form As Form1, ByVal address As String, ByVal title As String)
         form.strip_url_text.Text = address
-        form.ToolStripButton1.PerformClick()
+        form.strip_btn_go.PerformClick()
         Wait(Function() form.Text = title)
     End Sub
 
@@ -69,7 +69,7 @@ Public Class Form1Tests
     Public Sub Beenden_EndsProgram()
         Dim closed = False
         Run(Sub(form)
-                form.ToolStripMenuItem1.PerformClick()
+                form.BeendenToolStripMenuItem.PerformClick()
                 closed = form.IsDisposed
                 If Not closed Then form.Close()
             End Sub)
@@ -101,11 +101,11 @@ Public Class Form1Tests
             form.strip_url_text.Text = page
             Wait(Function() False, 0.5)
             Assert.Equal(page, form.strip_url_text.Text)
-            form.ToolStripButton1.PerformClick()
+            form.strip_btn_go.PerformClick()
             Wait(Function() form.Text = "Seite")
             Assert.Equal(page, form.strip_url_text.Text)
             form.strip_url_text.Text = ""
-            form.ToolStripButton1.PerformClick()
+            form.strip_btn_go.PerformClick()
             Wait(Function() False, 0.3)
             Assert.Equal(page, form.alnevik_browser.Url.OriginalString)
         End Using
@@ -142,7 +142,7 @@ Public Class Form1Tests
         Using form = Open()
             Go(form, page, "Vorher")
             form.strip_url_text.Text = "http://127.0.0.1:" & CType(server.LocalEndpoint, IPEndPoint).Port & "/"
-            form.ToolStripButton1.PerformClick()
+            form.strip_btn_go.PerformClick()
             form.strip_btn_stop.PerformClick()
             Wait(Function() sent)
             Wait(Function() False, 1)
