@@ -12,7 +12,7 @@ Public Class Form1
 
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
-        startseite = einstellungen.KryptonTextBox1.Text
+        startseite = einstellungen.txt_startseite.Text
 
         ' Started before the first navigation so the title and address follow the page from the
         ' start.
@@ -64,7 +64,7 @@ Public Class Form1
         einstellungen.ShowDialog()
         ' Read again after the dialog closes, whichever button closed it. Only Home uses the new
         ' value; the open page stays.
-        startseite = einstellungen.KryptonTextBox1.Text
+        startseite = einstellungen.txt_startseite.Text
     End Sub
 
     Private Sub BeendenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BeendenToolStripMenuItem.Click

@@ -23,7 +23,7 @@ Partial Class einstellungen
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.Label1 = New System.Windows.Forms.Label()
-        Me.KryptonTextBox1 = New ComponentFactory.Krypton.Toolkit.KryptonTextBox()
+        Me.txt_startseite = New ComponentFactory.Krypton.Toolkit.KryptonTextBox()
         Me.btn_ok = New System.Windows.Forms.Button()
         Me.btn_abbrechen = New System.Windows.Forms.Button()
         Me.SuspendLayout()
@@ -35,13 +35,13 @@ Partial Class einstellungen
         Me.Label1.Name = "Label1"
         Me.Label1.Text = "Startseite:"
         '
-        'KryptonTextBox1
+        'txt_startseite
         '
-        Me.KryptonTextBox1.Location = New System.Drawing.Point(80, 12)
-        Me.KryptonTextBox1.Name = "KryptonTextBox1"
-        Me.KryptonTextBox1.Size = New System.Drawing.Size(300, 20)
-        Me.KryptonTextBox1.TabIndex = 0
-        Me.KryptonTextBox1.Text = "about:blank"
+        Me.txt_startseite.Location = New System.Drawing.Point(80, 12)
+        Me.txt_startseite.Name = "txt_startseite"
+        Me.txt_startseite.Size = New System.Drawing.Size(300, 20)
+        Me.txt_startseite.TabIndex = 0
+        Me.txt_startseite.Text = "about:blank"
         '
         'btn_ok
         '
@@ -67,7 +67,7 @@ Partial Class einstellungen
         Me.CancelButton = Me.btn_abbrechen
         Me.ClientSize = New System.Drawing.Size(392, 79)
         Me.Controls.Add(Me.Label1)
-        Me.Controls.Add(Me.KryptonTextBox1)
+        Me.Controls.Add(Me.txt_startseite)
         Me.Controls.Add(Me.btn_ok)
         Me.Controls.Add(Me.btn_abbrechen)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog
@@ -79,7 +79,7 @@ Partial Class einstellungen
 
     End Sub
     Friend WithEvents Label1 As System.Windows.Forms.Label
-    Friend WithEvents KryptonTextBox1 As ComponentFactory.Krypton.Toolkit.KryptonTextBox
+    Friend WithEvents txt_startseite As ComponentFactory.Krypton.Toolkit.KryptonTextBox
     Friend WithEvents btn_ok As System.Windows.Forms.Button
     Friend WithEvents btn_abbrechen As System.Windows.Forms.Button
 

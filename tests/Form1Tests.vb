@@ -53,7 +53,7 @@ Public Class Form1Tests
     <Fact>
     Public Sub Start_ShowsStartPage()
         Dim page = MakePage("Startseite")
-        Ribbon_TEST.My.MyProject.Forms.einstellungen.KryptonTextBox1.Text = page
+        Ribbon_TEST.My.MyProject.Forms.einstellungen.txt_startseite.Text = page
         Dim title = "", address = ""
         Run(Sub(form)
                 Wait(Function() form.Text = "Startseite")
@@ -82,7 +82,7 @@ Public Class Form1Tests
         Using form = Open()
             form.BeginInvoke(New Action(Sub()
                                             Dim dialog = Application.OpenForms.OfType(Of einstellungen).Single()
-                                            dialog.KryptonTextBox1.Text = page
+                                            dialog.txt_startseite.Text = page
                                             dialog.btn_ok.PerformClick()
                                         End Sub))
             form.EinstellungenToolStripMenuItem.PerformClick()
